@@ -70,12 +70,15 @@ Public Class Form3Tests
         Assert.False(Ventana.Cobrar.Enabled)
     End Sub
 
-    <Fact>
-    Public Sub CerrarGuardaLasMarcasEnSuSitio()
+    'CERRAR O LA CAJA DE CIERRE DE LA BARRA DE TITULO
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub CerrarGuardaLasMarcasEnSuSitio(ByVal ConCerrar As Boolean)
         Abrir(1)
         Ventana.Siguiente.PerformClick()
         Ventana.Cobrar.PerformClick()
-        Ventana.Button4.PerformClick()
+        If ConCerrar Then Ventana.Button4.PerformClick() Else Ventana.Close()
         GuardarDatos(Carpeta)
         CargarDatos(Carpeta)
         Assert.Equal({True, False, True}, {CHEQ(1).Cobrado, CHEQ(2).Cobrado, CHEQ(3).Cobrado})
